@@ -93,6 +93,13 @@ Public Class Form3
         End If
     End Sub
 
+    Private Sub Form3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        g.Dispose()
+        penCPU.Dispose()
+        penProcs.Dispose()
+        penMem.Dispose()
+    End Sub
+
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         Me.Close()
     End Sub

@@ -92,6 +92,12 @@ Public Class Form3Tests
         form.Show()
         form.Button29.PerformClick()
         Assert.True(form.IsDisposed)
+        ' The panel's Graphics and the pens are released with the window: a released one refuses use.
+        Dim field = Function(name As String) GetType(control.Form3).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)
+        Assert.ThrowsAny(Of ArgumentException)(Function() field("g").ClipBounds)
+        For Each pen In {"penCPU", "penProcs", "penMem"}
+            Assert.ThrowsAny(Of ArgumentException)(Function() field(pen).Width)
+        Next
     End Sub
 
     <Fact>
