@@ -83,7 +83,6 @@ Public Class Form3
             temp.X = Me.Location.X + (e.X - MouseDownX)
             temp.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = temp
-            temp = Nothing
         End If
     End Sub
 
